@@ -421,9 +421,9 @@ Public Class AdvancedSettingsForm
     Private Sub CheckBox9_Click(sender As Object, e As EventArgs) Handles CheckBox9.Click
         Dim newByte As Byte
         If CheckBox9.Checked = True Then                                                    'Checkbox is indicating On
-            newByte = Convert.ToByte(D3589.SCR2writeBox.Text, 16) Or BBDontwaitFor300mVmask
+            newByte = Convert.ToByte(D3589.SCR2writeBox.Text, 16) Or BBDontwaitfor300mVMask
         Else                                                                                'Checkbox is indicating Off
-            newByte = Convert.ToByte(D3589.SCR2writeBox.Text, 16) And BBWaitFor300mVmask
+            newByte = Convert.ToByte(D3589.SCR2writeBox.Text, 16) And BBWaitfor300mVmask
         End If
 
         If newByte < 16 Then
@@ -440,9 +440,9 @@ Public Class AdvancedSettingsForm
     Private Sub CheckBox10_Click(sender As Object, e As EventArgs) Handles CheckBox10.Click
         Dim newByte As Byte
         If CheckBox10.Checked = True Then                                                    'Checkbox is indicating On
-            newByte = Convert.ToByte(D3589.SCR2writeBox.Text, 16) Or LDO2DontwaitFor300mVmask
+            newByte = Convert.ToByte(D3589.SCR2writeBox.Text, 16) Or LDO2Dontwaitfor300mVMask
         Else                                                                                'Checkbox is indicating Off
-            newByte = Convert.ToByte(D3589.SCR2writeBox.Text, 16) And LDO2WaitFor300mVmask
+            newByte = Convert.ToByte(D3589.SCR2writeBox.Text, 16) And LDO2Waitfor300mVmask
         End If
 
         If newByte < 16 Then
@@ -459,9 +459,9 @@ Public Class AdvancedSettingsForm
     Private Sub CheckBox11_Click(sender As Object, e As EventArgs) Handles CheckBox11.Click
         Dim newByte As Byte
         If CheckBox11.Checked = True Then                                                    'Checkbox is indicating On
-            newByte = Convert.ToByte(D3589.SCR2writeBox.Text, 16) Or LDO3dontWaitFor300mVmask
+            newByte = Convert.ToByte(D3589.SCR2writeBox.Text, 16) Or LDO3dontwaitfor300mVMask
         Else                                                                                'Checkbox is indicating Off
-            newByte = Convert.ToByte(D3589.SCR2writeBox.Text, 16) And LDO3WaitFor300mVmask
+            newByte = Convert.ToByte(D3589.SCR2writeBox.Text, 16) And LDO3Waitfor300mVmask
         End If
 
         If newByte < 16 Then
@@ -478,9 +478,9 @@ Public Class AdvancedSettingsForm
     Private Sub CheckBox12_Click(sender As Object, e As EventArgs) Handles CheckBox12.Click
         Dim newByte As Byte
         If CheckBox12.Checked = True Then                                                    'Checkbox is indicating On
-            newByte = Convert.ToByte(D3589.SCR2writeBox.Text, 16) Or LDO4DontwaitFor300mVmask
+            newByte = Convert.ToByte(D3589.SCR2writeBox.Text, 16) Or LDO4Dontwaitfor300mVMask
         Else                                                                                'Checkbox is indicating Off
-            newByte = Convert.ToByte(D3589.SCR2writeBox.Text, 16) And LDO4WaitFor300mVmask
+            newByte = Convert.ToByte(D3589.SCR2writeBox.Text, 16) And LDO4Waitfor300mVmask
         End If
 
         If newByte < 16 Then
